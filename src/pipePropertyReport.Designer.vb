@@ -28,6 +28,7 @@ Partial Class pipePropertyReport
         Me.propCombo = New System.Windows.Forms.ComboBox
         Me.diaCombo = New System.Windows.Forms.ComboBox
         Me.calButton = New System.Windows.Forms.Button
+        Me.resetButton = New System.Windows.Forms.Button
         Me.scheduleCombo = New System.Windows.Forms.ComboBox
         Me.materialCombo = New System.Windows.Forms.ComboBox
         Me.Label5 = New System.Windows.Forms.Label
@@ -104,6 +105,7 @@ Partial Class pipePropertyReport
         Me.pipeFrame.Controls.Add(Me.propCombo)
         Me.pipeFrame.Controls.Add(Me.diaCombo)
         Me.pipeFrame.Controls.Add(Me.calButton)
+        Me.pipeFrame.Controls.Add(Me.resetButton)
         Me.pipeFrame.Controls.Add(Me.scheduleCombo)
         Me.pipeFrame.Controls.Add(Me.materialCombo)
         Me.pipeFrame.Controls.Add(Me.Label5)
@@ -176,6 +178,19 @@ Partial Class pipePropertyReport
         Me.calButton.Size = New System.Drawing.Size(89, 25)
         Me.calButton.TabIndex = 4
         Me.calButton.Text = "Calculate"
+        '
+        'resetButton
+        '
+        Me.resetButton.BackColor = System.Drawing.SystemColors.Control
+        Me.resetButton.Cursor = System.Windows.Forms.Cursors.Default
+        Me.resetButton.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.resetButton.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.resetButton.Location = New System.Drawing.Point(88, 232)
+        Me.resetButton.Name = "resetButton"
+        Me.resetButton.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.resetButton.Size = New System.Drawing.Size(89, 25)
+        Me.resetButton.TabIndex = 21
+        Me.resetButton.Text = "Reset"
         '
         'scheduleCombo
         '
@@ -387,6 +402,7 @@ Partial Class pipePropertyReport
 	Public WithEvents propCombo As System.Windows.Forms.ComboBox
 	Public WithEvents diaCombo As System.Windows.Forms.ComboBox
 	Public WithEvents calButton As System.Windows.Forms.Button
+	Public WithEvents resetButton As System.Windows.Forms.Button
     Public WithEvents scheduleCombo As System.Windows.Forms.ComboBox
     Public WithEvents materialCombo As System.Windows.Forms.ComboBox
     Public WithEvents Label5 As System.Windows.Forms.Label

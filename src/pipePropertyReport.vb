@@ -1787,7 +1787,7 @@ Friend Class pipePropertyReport
     End Sub
 
     'Reset button initialization
-    Private Sub resetButton_Click()
+    Private Sub resetButton_Click() Handles resetButton.Click
         ' Restores the same defaults that the Init routines select. If any list is reordered, both
         ' places must change together.
         diaCombo.SelectedIndex = 14
