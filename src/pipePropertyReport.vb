@@ -1818,5 +1818,6 @@ Friend Class pipePropertyReport
     End Sub
 
     Private Sub Command1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Command1.Click
+        MsgBox(Me.Text & " version " & My.Application.Info.Version.ToString(), MsgBoxStyle.Information, Command1.Text)
     End Sub
 End Class
