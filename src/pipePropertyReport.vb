@@ -496,8 +496,8 @@ Friend Class pipePropertyReport
         steelIn(4, 8, 1) = 3.6529
         steelIn(4, 9, 0) = 0.203
         steelIn(4, 9, 1) = 5.793
-        steelIn(4, 10, 0) = 0.0#
-        steelIn(4, 10, 1) = 0.0#
+        steelIn(4, 10, 0) = 0.216
+        steelIn(4, 10, 1) = 7.5758
         steelIn(4, 11, 0) = 0.226
         steelIn(4, 11, 1) = 9.1092
         steelIn(4, 12, 0) = 0.237

@@ -108,6 +108,18 @@ Public Class PipePropertyReportTests
     End Sub
 
     <Fact>
+    Public Sub ThreeInchStandardHasTheSchedule40Wall()
+        Dim results = resultForm.DefInstance
+        Dim labels As String() = Nothing
+        Calculate(Sub(window)
+                      labels = {results.thickRes.Text, results.weightRes.Text}
+                      window.Close()
+                  End Sub, "3", "STD")
+        Assert.Equal({results}, seen)
+        Assert.Equal({"0.216000 in", "7.575800 lb/ft"}, labels)
+    End Sub
+
+    <Fact>
     Public Sub SizeAndScheduleWithNoWallShowTheMismatchWindow()
         Dim mismatch = errorForm.DefInstance
         Dim message As String = Nothing
