@@ -1737,15 +1737,15 @@ Friend Class pipePropertyReport
             ' therefore come out in the square, cube and fourth power of the chosen unit, which
             ' matches the "^2", "^3" and "^4" suffixes written after them.
             outDia = convLength(nomDia, propCombo.Text)
-            resultForm.DefInstance.outDiaRes.Text = FormatNumber(Str(outDia), 6) & " " & propCombo.Text
+            resultForm.DefInstance.outDiaRes.Text = FormatNumber(outDia, 6) & " " & propCombo.Text
 
             ' thick stays in inches for the surface-area path below. Only convThick is in the
             ' display unit, and the inside diameter must be built from outDia and convThick
             ' together so both are in the same unit.
             convThick = convLength(thick, propCombo.Text)
             inDia = calInsideDia(outDia, convThick)
-            resultForm.DefInstance.inDiaRes.Text = FormatNumber(Str(inDia), 6) & " " & propCombo.Text
-            resultForm.DefInstance.thickRes.Text = FormatNumber(Str(convThick), 6) & " " & propCombo.Text
+            resultForm.DefInstance.inDiaRes.Text = FormatNumber(inDia, 6) & " " & propCombo.Text
+            resultForm.DefInstance.thickRes.Text = FormatNumber(convThick, 6) & " " & propCombo.Text
             ' Example for 6 inch schedule 40 in inches: outside 6.625, wall 0.28, inside 6.065.
             ' That gives a flow area of about 28.89 in^2 and a metal area of about 5.581 in^2.
             resultForm.DefInstance.CSRes.Text = FormatNumber(calCS(inDia), 6) & " " & propCombo.Text & "^2"
@@ -1774,7 +1774,7 @@ Friend Class pipePropertyReport
             ' getWeight returns the table weight, which convWeight treats as pounds per foot, its
             ' factor-1 units.
             weight = convWeight(getWeight(diaCombo.Text, scheduleCombo.Text, materialCombo.Text), weightCombo1.Text, weightCombo2.Text)
-            resultForm.DefInstance.weightRes.Text = FormatNumber(Str(weight), 6) & " " & weightCombo1.Text & "/" & weightCombo2.Text
+            resultForm.DefInstance.weightRes.Text = FormatNumber(weight, 6) & " " & weightCombo1.Text & "/" & weightCombo2.Text
             ' The results form is shown modally, and only after every label is set.
             VB6.ShowForm(resultForm.DefInstance, 1, Me)
         End If

@@ -120,6 +120,23 @@ Public Class PipePropertyReportTests
     End Sub
 
     <Fact>
+    Public Sub CalculateWritesNumbersInTheUsersCulture()
+        Dim results = resultForm.DefInstance
+        Dim labels As String() = Nothing
+        Dim before = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            Calculate(Sub(window)
+                          labels = {results.outDiaRes.Text, results.inDiaRes.Text, results.thickRes.Text, results.weightRes.Text}
+                          window.Close()
+                      End Sub)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = before
+        End Try
+        Assert.Equal({"6,625000 in", "6,065000 in", "0,280000 in", "18,974100 lb/ft"}, labels)
+    End Sub
+
+    <Fact>
     Public Sub SizeAndScheduleWithNoWallShowTheMismatchWindow()
         Dim mismatch = errorForm.DefInstance
         Dim message As String = Nothing
