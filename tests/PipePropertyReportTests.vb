@@ -56,6 +56,16 @@ Public Class PipePropertyReportTests
         Watch(AddressOf main.calButton.PerformClick, look)
     End Sub
 
+    ''' <summary>Calculates with the choices and returns what read takes from the results window while it is open.</summary>
+    Private Function ResultLabels(ByVal read As Func(Of resultForm, String()), ParamArray choices As String()) As String()
+        Dim labels As String() = Nothing
+        Calculate(Sub(window)
+                      labels = read(DirectCast(window, resultForm))
+                      window.Close()
+                  End Sub, choices)
+        Return labels
+    End Function
+
     ''' <summary>The main window's lists: size, schedule, material, then the units, in the order of its rows.</summary>
     Private Shared Function Lists(ByVal window As pipePropertyReport) As ComboBox()
         Return {window.diaCombo, window.scheduleCombo, window.materialCombo, window.propCombo, window.areaCombo1, window.areaCombo2, window.weightCombo1, window.weightCombo2}
@@ -80,15 +90,12 @@ Public Class PipePropertyReportTests
 
     <Fact>
     Public Sub CalculateShowsTheResultsModallyForTheDefaults()
-        Dim results = resultForm.DefInstance
-        Dim labels As String() = Nothing
-        Calculate(Sub(window)
-                      Assert.True(window.Modal)
-                      Assert.Same(main, window.Owner)
-                      labels = {results.nomDiaRes.Text, results.scheRes.Text, results.matRes.Text, results.outDiaRes.Text, results.inDiaRes.Text, results.thickRes.Text, results.weightRes.Text}
-                      window.Close()
-                  End Sub)
-        Assert.Equal({results}, seen)
+        Dim labels = ResultLabels(Function(results)
+                                      Assert.True(results.Modal)
+                                      Assert.Same(main, results.Owner)
+                                      Return {results.nomDiaRes.Text, results.scheRes.Text, results.matRes.Text, results.outDiaRes.Text, results.inDiaRes.Text, results.thickRes.Text, results.weightRes.Text}
+                                  End Function)
+        Assert.Equal({resultForm.DefInstance}, seen)
         Assert.Equal({"6 in", "40", "Steel", "6.625000 in", "6.065000 in", "0.280000 in", "18.974100 lb/ft"}, labels)
     End Sub
 
@@ -98,38 +105,25 @@ Public Class PipePropertyReportTests
         ' In mm: 2.375 x 25.4 = 60.325, 0.218 x 25.4 = 5.5372, inside 60.325 - 2 x 5.5372 = 49.2506.
         ' Outside surface pi x 2.375 x 0.0254 = 0.189517 m^2/m, inside pi x 1.939 x 0.0254 = 0.154725.
         ' Aluminium weighs 0.35 of steel: 5.022 x 0.35 x 0.4535924 / 0.3048 = 2.615746 kg/m.
-        Dim results = resultForm.DefInstance
-        Dim labels As String() = Nothing
-        Calculate(Sub(window)
-                      labels = {results.outDiaRes.Text, results.thickRes.Text, results.inDiaRes.Text, results.outSurfRes.Text, results.inSurfRes.Text, results.weightRes.Text}
-                      window.Close()
-                  End Sub, "2", "80", "Aluminium", "mm", "m^2", "m", "kg", "m")
+        Dim labels = ResultLabels(Function(results) {results.outDiaRes.Text, results.thickRes.Text, results.inDiaRes.Text, results.outSurfRes.Text, results.inSurfRes.Text, results.weightRes.Text},
+                                  "2", "80", "Aluminium", "mm", "m^2", "m", "kg", "m")
         Assert.Equal({"60.325000 mm", "5.537200 mm", "49.250600 mm", "0.189517 m^2/m", "0.154725 m^2/m", "2.615746 kg/m"}, labels)
     End Sub
 
     <Fact>
     Public Sub ThreeInchStandardHasTheSchedule40Wall()
-        Dim results = resultForm.DefInstance
-        Dim labels As String() = Nothing
-        Calculate(Sub(window)
-                      labels = {results.thickRes.Text, results.weightRes.Text}
-                      window.Close()
-                  End Sub, "3", "STD")
-        Assert.Equal({results}, seen)
+        Dim labels = ResultLabels(Function(results) {results.thickRes.Text, results.weightRes.Text}, "3", "STD")
+        Assert.Equal({resultForm.DefInstance}, seen)
         Assert.Equal({"0.216000 in", "7.575800 lb/ft"}, labels)
     End Sub
 
     <Fact>
     Public Sub CalculateWritesNumbersInTheUsersCulture()
-        Dim results = resultForm.DefInstance
         Dim labels As String() = Nothing
         Dim before = Threading.Thread.CurrentThread.CurrentCulture
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
         Try
-            Calculate(Sub(window)
-                          labels = {results.outDiaRes.Text, results.inDiaRes.Text, results.thickRes.Text, results.weightRes.Text}
-                          window.Close()
-                      End Sub)
+            labels = ResultLabels(Function(results) {results.outDiaRes.Text, results.inDiaRes.Text, results.thickRes.Text, results.weightRes.Text})
         Finally
             Threading.Thread.CurrentThread.CurrentCulture = before
         End Try
