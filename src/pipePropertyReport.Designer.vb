@@ -40,7 +40,7 @@ Partial Class pipePropertyReport
         Me.scheduleLabel = New System.Windows.Forms.Label
         Me.diaLabel = New System.Windows.Forms.Label
         Me.reportLabel = New System.Windows.Forms.Label
-        Me.Command1 = New System.Windows.Forms.Button
+        Me.aboutButton = New System.Windows.Forms.Button
         Me.Image1 = New System.Windows.Forms.PictureBox
         Me.Image2 = New System.Windows.Forms.PictureBox
         Me.pipeFrame.SuspendLayout()
@@ -335,18 +335,18 @@ Partial Class pipePropertyReport
         Me.reportLabel.TabIndex = 6
         Me.reportLabel.Text = "Report:"
         '
-        'Command1
+        'aboutButton
         '
-        Me.Command1.BackColor = System.Drawing.SystemColors.Control
-        Me.Command1.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Command1.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Command1.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Command1.Location = New System.Drawing.Point(0, 44)
-        Me.Command1.Name = "Command1"
-        Me.Command1.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Command1.Size = New System.Drawing.Size(150, 23)
-        Me.Command1.TabIndex = 0
-        Me.Command1.Text = "About Us"
+        Me.aboutButton.BackColor = System.Drawing.SystemColors.Control
+        Me.aboutButton.Cursor = System.Windows.Forms.Cursors.Default
+        Me.aboutButton.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.aboutButton.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.aboutButton.Location = New System.Drawing.Point(0, 44)
+        Me.aboutButton.Name = "aboutButton"
+        Me.aboutButton.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.aboutButton.Size = New System.Drawing.Size(150, 23)
+        Me.aboutButton.TabIndex = 0
+        Me.aboutButton.Text = "About Us"
         '
         'Image1
         '
@@ -378,7 +378,7 @@ Partial Class pipePropertyReport
         Me.Controls.Add(Me.areaCombo2)
         Me.Controls.Add(Me.areaCombo1)
         Me.Controls.Add(Me.pipeFrame)
-        Me.Controls.Add(Me.Command1)
+        Me.Controls.Add(Me.aboutButton)
         Me.Controls.Add(Me.Image1)
         Me.Controls.Add(Me.Image2)
         Me.Cursor = System.Windows.Forms.Cursors.Default
@@ -415,7 +415,7 @@ Partial Class pipePropertyReport
     Public WithEvents diaLabel As System.Windows.Forms.Label
     Public WithEvents reportLabel As System.Windows.Forms.Label
 	Public WithEvents pipeFrame As System.Windows.Forms.Panel
-    Public WithEvents Command1 As System.Windows.Forms.Button
+    Public WithEvents aboutButton As System.Windows.Forms.Button
     Public WithEvents Image1 As System.Windows.Forms.PictureBox
     Public WithEvents Image2 As System.Windows.Forms.PictureBox
 #End Region 

@@ -1817,7 +1817,7 @@ Friend Class pipePropertyReport
         steel_Init(steel)
     End Sub
 
-    Private Sub Command1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Command1.Click
-        MsgBox(Me.Text & " version " & My.Application.Info.Version.ToString(), MsgBoxStyle.Information, Command1.Text)
+    Private Sub aboutButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles aboutButton.Click
+        MsgBox(Me.Text & " version " & My.Application.Info.Version.ToString(), MsgBoxStyle.Information, aboutButton.Text)
     End Sub
 End Class

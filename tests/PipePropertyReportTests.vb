@@ -171,7 +171,7 @@ Public Class PipePropertyReportTests
         main.Show()
         Dim title As String = Nothing, text As String = Nothing
         ' Mono's message box keeps its text in the field msgbox_text.
-        Watch(AddressOf main.Command1.PerformClick,
+        Watch(AddressOf main.aboutButton.PerformClick,
               Sub(box)
                   title = box.Text
                   text = CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
