@@ -1634,11 +1634,11 @@ Friend Class pipePropertyReport
     Private Sub calButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles calButton.Click
         Dim inDia As Double
         Dim inertia As Double
-        Dim nomDia As Double
+        Dim outDiaInches As Double
         Dim outDia As Double
         Dim thick As Double
         Dim convThick As Double
-        Dim nomInDia As Double
+        Dim inDiaInches As Double
         Dim inSurf As Double
         Dim outSurf As Double
         Dim weight As Double
@@ -1665,78 +1665,78 @@ Friend Class pipePropertyReport
 
             ' Conversion to inches
             Select Case diaCombo.Text
-                ' These Case strings must match the diaCombo items exactly. nomDia gets the
-                ' outside diameter in inches, not the nominal size; for example, "6" gives 6.625.
+                ' These Case strings must match the diaCombo items exactly. outDiaInches gets the
+                ' outside diameter for the nominal size; for example, "6" gives 6.625.
                 ' A size that matches no case leaves it at 0.
                 Case "1/8"
-                    nomDia = 0.405
+                    outDiaInches = 0.405
                 Case "1/4"
-                    nomDia = 0.54
+                    outDiaInches = 0.54
                 Case "3/8"
-                    nomDia = 0.675
+                    outDiaInches = 0.675
                 Case "1/2"
-                    nomDia = 0.84
+                    outDiaInches = 0.84
                 Case "3/4"
-                    nomDia = 1.05
+                    outDiaInches = 1.05
                 Case "1"
-                    nomDia = 1.315
+                    outDiaInches = 1.315
                 Case "1-1/4"
-                    nomDia = 1.66
+                    outDiaInches = 1.66
                 Case "1-1/2"
-                    nomDia = 1.9
+                    outDiaInches = 1.9
                 Case "2"
-                    nomDia = 2.375
+                    outDiaInches = 2.375
                 Case "2-1/2"
-                    nomDia = 2.875
+                    outDiaInches = 2.875
                 Case "3"
-                    nomDia = 3.5
+                    outDiaInches = 3.5
                 Case "3-1/2"
-                    nomDia = 4.0
+                    outDiaInches = 4.0
                 Case "4"
-                    nomDia = 4.5
+                    outDiaInches = 4.5
                 Case "5"
-                    nomDia = 5.563
+                    outDiaInches = 5.563
                 Case "6"
-                    nomDia = 6.625
+                    outDiaInches = 6.625
                 Case "8"
-                    nomDia = 8.625
+                    outDiaInches = 8.625
                 Case "10"
-                    nomDia = 10.75
+                    outDiaInches = 10.75
                 Case "12"
-                    nomDia = 12.75
+                    outDiaInches = 12.75
                 Case "14"
-                    nomDia = 14.0
+                    outDiaInches = 14.0
                 Case "16"
-                    nomDia = 16.0
+                    outDiaInches = 16.0
                 Case "18"
-                    nomDia = 18.0
+                    outDiaInches = 18.0
                 Case "20"
-                    nomDia = 20.0
+                    outDiaInches = 20.0
                 Case "22"
-                    nomDia = 22.0
+                    outDiaInches = 22.0
                 Case "24"
-                    nomDia = 24.0
+                    outDiaInches = 24.0
                 Case "26"
-                    nomDia = 26.0
+                    outDiaInches = 26.0
                 Case "28"
-                    nomDia = 28.0
+                    outDiaInches = 28.0
                 Case "30"
-                    nomDia = 30.0
+                    outDiaInches = 30.0
                 Case "32"
-                    nomDia = 32.0
+                    outDiaInches = 32.0
                 Case "34"
-                    nomDia = 34.0
+                    outDiaInches = 34.0
                 Case "36"
-                    nomDia = 36.0
+                    outDiaInches = 36.0
                 Case "42"
-                    nomDia = 42.0
+                    outDiaInches = 42.0
             End Select
 
 
             ' Lengths are converted before any section formula runs. Areas, inertia and modulus
             ' therefore come out in the square, cube and fourth power of the chosen unit, which
             ' matches the "^2", "^3" and "^4" suffixes written after them.
-            outDia = convLength(nomDia, propCombo.Text)
+            outDia = convLength(outDiaInches, propCombo.Text)
             resultForm.DefInstance.outDiaRes.Text = FormatNumber(outDia, 6) & " " & propCombo.Text
 
             ' thick stays in inches for the surface-area path below. Only convThick is in the
@@ -1759,16 +1759,16 @@ Friend Class pipePropertyReport
             resultForm.DefInstance.modRes.Text = FormatNumber(calMod(inDia, outDia), 6) & " " & propCombo.Text & "^3"
             resultForm.DefInstance.radiusRes.Text = FormatNumber(calRadius(inertia, inDia, outDia), 6) & " " & propCombo.Text
 
-            ' Surface area uses nomDia and thick in inches, not the converted lengths, because
+            ' Surface area uses outDiaInches and thick in inches, not the converted lengths, because
             ' convSurfArea expects square inches per inch. Passing converted lengths would apply
             ' the unit change twice.
-            outSurf = convSurfArea(calOutSurfArea(nomDia), areaCombo1.Text, areaCombo2.Text)
+            outSurf = convSurfArea(calOutSurfArea(outDiaInches), areaCombo1.Text, areaCombo2.Text)
             resultForm.DefInstance.outSurfRes.Text = FormatNumber(outSurf, 6) & " " & areaCombo1.Text & "/" & areaCombo2.Text
 
             ' This inside diameter is in inches for the surface-area conversion. It can differ
             ' from inDia above, which is in the display unit.
-            nomInDia = calInsideDia(nomDia, thick)
-            inSurf = convSurfArea(calInSurfArea(nomInDia), areaCombo1.Text, areaCombo2.Text)
+            inDiaInches = calInsideDia(outDiaInches, thick)
+            inSurf = convSurfArea(calInSurfArea(inDiaInches), areaCombo1.Text, areaCombo2.Text)
             resultForm.DefInstance.inSurfRes.Text = FormatNumber(inSurf, 6) & " " & areaCombo1.Text & "/" & areaCombo2.Text
 
             ' getWeight returns the table weight, which convWeight treats as pounds per foot, its
