@@ -1643,7 +1643,6 @@ Friend Class pipePropertyReport
         Dim outSurf As Double
         Dim weight As Double
  
-        Dim form1 As New resultForm
         ' The results form is the shared default instance. Every calculation overwrites the same
         ' labels before the form is shown again.
         resultForm.DefInstance.nomDiaRes.Text = diaCombo.Text & " in"
