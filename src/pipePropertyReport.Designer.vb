@@ -1,4 +1,3 @@
-Imports System.ComponentModel
 Partial Class pipePropertyReport
 #Region "Windows Form Designer generated code "
     'Form overrides dispose to clean up the component list.
