@@ -38,7 +38,7 @@ Partial Class errorForm
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.WindowsDefaultLocation
-        Me.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, CType(3, System.Drawing.GraphicsUnit), CType(0, Byte))
+        Me.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.BackColor = System.Drawing.SystemColors.Control
         Me.ControlBox = True
@@ -54,7 +54,7 @@ Partial Class errorForm
         Me.errorFrame.Size = New System.Drawing.Size(313, 209)
         Me.errorFrame.Location = New System.Drawing.Point(0, 0)
         Me.errorFrame.TabIndex = 0
-        Me.errorFrame.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, CType(3, System.Drawing.GraphicsUnit), CType(0, Byte))
+        Me.errorFrame.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.errorFrame.Enabled = True
         Me.errorFrame.ForeColor = System.Drawing.SystemColors.ControlText
         Me.errorFrame.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -65,7 +65,7 @@ Partial Class errorForm
         Me.exitButton.Size = New System.Drawing.Size(89, 25)
         Me.exitButton.Location = New System.Drawing.Point(112, 152)
         Me.exitButton.TabIndex = 2
-        Me.exitButton.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, CType(3, System.Drawing.GraphicsUnit), CType(0, Byte))
+        Me.exitButton.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.exitButton.BackColor = System.Drawing.SystemColors.Control
         Me.exitButton.CausesValidation = True
         Me.exitButton.Enabled = True
@@ -80,7 +80,7 @@ Partial Class errorForm
         Me.errorLabel.Size = New System.Drawing.Size(233, 73)
         Me.errorLabel.Location = New System.Drawing.Point(40, 64)
         Me.errorLabel.TabIndex = 1
-        Me.errorLabel.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, CType(3, System.Drawing.GraphicsUnit), CType(0, Byte))
+        Me.errorLabel.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.errorLabel.Enabled = True
         Me.errorLabel.ForeColor = System.Drawing.SystemColors.ControlText
         Me.errorLabel.Cursor = System.Windows.Forms.Cursors.Default
